@@ -40,6 +40,9 @@ Public Class MainForm
         ' dist is not positive.
         If (dist > 0) And (reading0 >= 0) And Double.TryParse(TxtReading0.Text, reading0) And Double.TryParse(txtReading1.Text, reading1) And
             Double.TryParse(TxtVol.Text, volume) And Double.TryParse(TxtPrice.Text, price) Then
+            carMilage.Dist = dist
+            carMilage.Volume = volume
+            carMilage.Price = price
             carMilage.ConsKmLit()
             carMilage.ConsLitKm()
             carMilage.ConsLitMile()
