@@ -8,6 +8,9 @@ Public Class MainForm
     Private dist As Double
 
     Private carMilage As fuelCalc
+    Private person As bmrCalc
+    'the texts of ListBox1's lines, before any figure is added to them
+    Private bmrLines(7) As String
 
     'form initialization
 
@@ -23,6 +26,8 @@ Public Class MainForm
     Private Sub InitializeGUI()
 
         carMilage = New fuelCalc
+        person = New bmrCalc
+        ListBox1.Items.CopyTo(bmrLines, 0)
     End Sub
 
     'any validation checks should be performed here
@@ -75,5 +80,42 @@ Public Class MainForm
 
             MessageBox.Show("invalid input")
         End If
+    End Sub
+
+    'checks the BMR input and, like valid(), reports any problem to the user
+    Private Function validBMR() As Boolean
+        Dim levels() As RadioButton = {rbtnSed, rbtnLight, rbtnModerate, rbtnVery, rbtnExtra}
+        person.Male = RbtnMale.Checked
+        person.Activity = Array.FindIndex(levels, Function(level) level.Checked)
+
+        If (rbtnFemale.Checked Or RbtnMale.Checked) And (person.Activity >= 0) And Double.TryParse(txtAge.Text, person.Age) And
+            Double.TryParse(txtHeight.Text, person.Height) And Double.TryParse(txtWeight.Text, person.Weight) Then
+            Return True
+        End If
+        MsgBox("Please write a valid number and choose a gender and an activity level")
+        Return False
+    End Function
+
+    Private Sub updateBMR()
+        Dim maintain As Double = person.Maintain
+        Dim figures() As Double = {person.Bmr, maintain, maintain - 500, maintain - 1000, maintain + 500, maintain + 1000}
+
+        For i As Integer = 0 To 5
+            ListBox1.Items(i) = bmrLines(i) & ": " & Math.Round(figures(i))
+        Next
+    End Sub
+
+    Private Sub btnBMR_Click(sender As Object, e As EventArgs) Handles btnBMR.Click
+        If validBMR() Then
+            updateBMR()
+        End If
+    End Sub
+
+    'radio buttons cannot be unchecked by clicking them, nor a list line deselected
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        For Each choice As RadioButton In {rbtnFemale, RbtnMale, rbtnSed, rbtnLight, rbtnModerate, rbtnVery, rbtnExtra}
+            choice.Checked = False
+        Next
+        ListBox1.ClearSelected()
     End Sub
 End Class
